@@ -33,16 +33,13 @@ Public Class ProgramTests
 
     <Fact>
     Public Sub StartOpensErrorWindowAndOkEndsTheRun()
-        Dim shown As Form = Nothing
+        Dim window As Global.WinCT_Counting.Form5 = Nothing
         RunProgram(Sub(app)
-                       shown = app.OpenForms(0)
-                       Dim window = DirectCast(app.OpenForms(0), Global.WinCT_Counting.Form5)
-                       window.ErrorText1.Text = "Port COM1 not found"
+                       window = Assert.IsType(Of Global.WinCT_Counting.Form5)(app.ApplicationContext.MainForm)
                        Assert.True(window.Visible)
                        window.Command1.PerformClick()
                    End Sub)
-        Assert.IsType(Of Global.WinCT_Counting.Form5)(shown)
-        Assert.True(shown.IsDisposed)
+        Assert.True(window.IsDisposed)
     End Sub
 
     <Fact>
@@ -50,7 +47,7 @@ Public Class ProgramTests
         Dim port = "COM" & Guid.NewGuid().ToString("N")
         RunProgram(Sub(app)
                        Global.WinCT_Counting.My.MySettings.Default.Port = port
-                       app.OpenForms(0).Close()
+                       app.ApplicationContext.MainForm.Close()
                    End Sub)
         Dim settings = Global.WinCT_Counting.My.MySettings.Default
         settings.Reload()
